@@ -1,7 +1,7 @@
 Partial Class cmdImprimir
     Inherits System.Windows.Forms.PictureBox
 
-    'PictureBox overrides dispose so that the component list disposed.
+    'PictureBox overrides dispose so that the component list is disposed.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
             If Not (components Is Nothing) Then
